@@ -213,7 +213,7 @@ Public Class frmTrois
 
     Private Sub CliqueTuile(ByVal sender As Object, ByVal e As System.EventArgs)
         'Lie l'index de la tuile avec son numéro
-        Dim I As Byte = sender.name.ToString.Trim("picTuile")
+        Dim I As Byte = sender.name.ToString.Trim("p"c, "i"c, "c"c, "T"c, "u"c, "l"c, "e"c)
         If picSuivant.Tag = mtagBalais Then
             'Une balais
             If sender.tag = mtagOurs Then
@@ -341,7 +341,7 @@ Public Class frmTrois
 
         'reinitialiser le score
         mintScore = 0
-        mintScore = 0
+        lblScore.Text = mintScore
         picStockage.Tag = mtagVide
         mbytLevel = 0
         ' Setup merges leave Add5 pictures, so every tile is redrawn from its tag.

@@ -1,0 +1,71 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' frmTrois ouvert comme le programme l'ouvre, dans un dossier de travail neuf. Une minuterie
+''' ferme les fenêtres modales (messages et feuille de pointage) et note ce qu'elles étaient.
+''' </summary>
+Public Class Partie
+    Implements IDisposable
+
+    Public ReadOnly Jeu As New frmTrois
+    Public ReadOnly Titres As New List(Of String)
+    Public Feuille As Form
+    Private ReadOnly tmrModales As New Timer With {.Interval = 50}
+
+    Public Sub New(Optional ByVal lignes() As String = Nothing)
+        Environment.CurrentDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+        If lignes IsNot Nothing Then IO.File.WriteAllLines("DernierePartie.txt", lignes)
+        AddHandler tmrModales.Tick, AddressOf FermerLesModales
+        tmrModales.Start()
+        Jeu.Show()
+    End Sub
+
+    Private Sub FermerLesModales(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.Modal Then
+                If TypeOf f Is frmPointage Then Feuille = f Else Titres.Add(f.Text)
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    Public Function Ctl(ByVal nom As String) As Control
+        Return If(Jeu.Controls(nom), Feuille.Controls(nom))
+    End Function
+
+    Public Function Tuile(ByVal I As Integer) As PictureBox
+        Return Ctl("picTuile" & I)
+    End Function
+
+    ''' <summary>Vide la grille, pose les paires (tuile, tag) et met suivant en main.</summary>
+    Public Sub Poser(ByVal suivant As Integer, ByVal ParamArray paires() As Integer)
+        For I = 0 To 35
+            Tuile(I).Tag = CByte(0)
+        Next
+        For K = 0 To paires.Length - 1 Step 2
+            Tuile(paires(K)).Tag = CByte(paires(K + 1))
+        Next
+        Ctl("picSuivant").Tag = suivant
+    End Sub
+
+    ''' <summary>Le clic d'un joueur: OnClick lève l'événement Click.</summary>
+    Public Sub Cliquer(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Public Function Tags() As Integer()
+        Return Enumerable.Range(0, 36).Select(Function(I) CInt(Tuile(I).Tag)).ToArray()
+    End Function
+
+    Public Function Composant(ByVal nom As String) As Object
+        Return GetType(frmTrois).GetField("_" & nom, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Jeu)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Jeu.Close()
+        tmrModales.Stop()
+        Jeu.Dispose()
+    End Sub
+End Class
