@@ -47,13 +47,11 @@ Public Class JeuTests
 
     <Fact>
     Public Sub LaFermetureSauvegardeLaPartie()
-        Dim p As New Partie
-        Dim tags = p.Tags()
-        Dim suivant = p.Ctl("picSuivant").Tag
+        Dim p As New Partie(Sauvegarde(41))
+        IO.File.Delete("DernierePartie.txt")
         p.Dispose()
         Assert.Equal("Au revoir!", p.Titres.Last())
-        Dim lignes = IO.File.ReadAllLines("DernierePartie.txt")
-        Assert.Equal({"0", "0", CStr(suivant), "0"}.Concat(tags.Select(Function(t) CStr(t))).Concat({"0"}), lignes)
+        Assert.Equal(Sauvegarde(41), IO.File.ReadAllLines("DernierePartie.txt"))
     End Sub
 
     <Fact>
@@ -141,6 +139,7 @@ Public Class JeuTests
             p.Cliquer(p.Tuile(5))
             FinirLaPartie(p)
             Assert.NotNull(p.Feuille)
+            Assert.DoesNotContain(CType(p.Composant("dlgApercue"), Form).Text, p.Titres)
             Assert.Equal("100", p.Ctl("lblInitial").Text)
             Assert.Equal("17 * 5 = 85", p.Ctl("lblMaison").Text)
             Assert.Equal("18 * 10 = 180", p.Ctl("lblBloc").Text)
@@ -153,16 +152,18 @@ Public Class JeuTests
 
     <Fact>
     Public Sub LaFeuilleSImprimeEnApercu()
-        Using p As New Partie
+        Using p As New Partie With {.Imprimer = True}
             FinirLaPartie(p)
-            Dim document As Printing.PrintDocument = p.Composant("prtDocument")
+            Dim apercu As PrintPreviewDialog = p.Composant("dlgApercue")
+            Assert.Contains(apercu.Text, p.Titres)
+            Assert.Same(p.Composant("prtDocument"), apercu.Document)
             Dim controleur As New Printing.PreviewPrintController
-            document.PrintController = controleur
-            document.Print()
+            apercu.Document.PrintController = controleur
+            apercu.Document.Print()
             Dim pages = controleur.GetPreviewPageInfo()
             Assert.Single(pages)
             Dim page As New Bitmap(pages(0).Image)
-            Dim bleus = From x In Enumerable.Range(0, page.Width) From y In Enumerable.Range(0, page.Height) Where page.GetPixel(x, y).B > 200 AndAlso page.GetPixel(x, y).R < 100 Select 1
+            Dim bleus = From x In Enumerable.Range(0, page.Width) From y In Enumerable.Range(0, page.Height) Where page.GetPixel(x, y).ToArgb() = Color.Blue.ToArgb() Select 1
             Assert.NotEmpty(bleus)
         End Using
     End Sub
@@ -171,8 +172,13 @@ Public Class JeuTests
     Public Sub LeModeTricheDonneDesChateauxEtUnTricheur()
         Using p As New Partie
             p.Cliquer(p.Ctl("ModeTriche1"))
+            p.Cliquer(p.Ctl("ModeTriche1"))
             p.Poser(Gazon)
             p.Cliquer(p.Tuile(0))
+            Assert.NotEqual(Chateau, CInt(p.Ctl("picSuivant").Tag))
+            p.Cliquer(p.Ctl("ModeTriche1"))
+            p.Ctl("picSuivant").Tag = Gazon
+            p.Cliquer(p.Tuile(1))
             Assert.Equal(Chateau, CInt(p.Ctl("picSuivant").Tag))
             FinirLaPartie(p)
             Assert.Equal("Tricheur", p.Ctl("lblFinDePartie").Text)

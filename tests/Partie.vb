@@ -12,6 +12,8 @@ Public Class Partie
     Public ReadOnly Jeu As New frmTrois
     Public ReadOnly Titres As New List(Of String)
     Public Feuille As Form
+    ''' <summary>La réponse du joueur à la feuille de pointage: Imprimer, ou Ne Pas Imprimer.</summary>
+    Public Imprimer As Boolean
     Private ReadOnly tmrModales As New Timer With {.Interval = 50}
 
     Public Sub New(Optional ByVal lignes() As String = Nothing)
@@ -25,8 +27,13 @@ Public Class Partie
     Private Sub FermerLesModales(ByVal sender As Object, ByVal e As EventArgs)
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             If f.Modal Then
-                If TypeOf f Is frmPointage Then Feuille = f Else Titres.Add(f.Text)
-                f.Close()
+                If TypeOf f Is frmPointage Then
+                    Feuille = f
+                    CType(If(Imprimer, f.AcceptButton, f.CancelButton), Button).PerformClick()
+                Else
+                    Titres.Add(f.Text)
+                    f.Close()
+                End If
             End If
         Next
     End Sub
