@@ -4,16 +4,7 @@
 Public Class ModeTriche
     Inherits UserControl
 
-    Private mboolHey As Boolean
-
-    Public Property Hey() As Boolean
-        Get
-            Return mboolHey
-        End Get
-        Set(ByVal value As Boolean)
-            mboolHey = value
-        End Set
-    End Property
+    Public Property Hey As Boolean
 
     Private Sub Basculer(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
         Hey = Not Hey

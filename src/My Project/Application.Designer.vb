@@ -2,7 +2,6 @@ Namespace My
 
     Partial Friend Class MyApplication
 
-        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.Trois.frmTrois
         End Sub
