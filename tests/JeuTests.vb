@@ -126,9 +126,9 @@ Public Class JeuTests
         End Using
     End Sub
 
-    ''' <summary>Un damier de maisons et de blocs, plein sauf la tuile 35, où va un gazon.</summary>
+    ''' <summary>Un ours, une roche et un damier de maisons et de blocs, plein sauf la tuile 35, où va un gazon.</summary>
     Private Shared Sub FinirLaPartie(ByVal p As Partie)
-        p.Poser(Gazon, Enumerable.Range(0, 35).SelectMany(Function(I) {I, If((I \ 6 + I Mod 6) Mod 2 = 0, Maison, Bloc)}).ToArray())
+        p.Poser(Gazon, {0, Ours, 1, Roche}.Concat(Enumerable.Range(2, 33).SelectMany(Function(I) {I, If((I \ 6 + I Mod 6) Mod 2 = 0, Maison, Bloc)})).ToArray())
         p.Cliquer(p.Tuile(35))
     End Sub
 
@@ -141,10 +141,12 @@ Public Class JeuTests
             Assert.NotNull(p.Feuille)
             Assert.DoesNotContain(CType(p.Composant("dlgApercue"), Form).Text, p.Titres)
             Assert.Equal("100", p.Ctl("lblInitial").Text)
-            Assert.Equal("17 * 5 = 85", p.Ctl("lblMaison").Text)
-            Assert.Equal("18 * 10 = 180", p.Ctl("lblBloc").Text)
-            Assert.Equal("365", p.Ctl("lblFinal").Text)
-            Assert.Equal("365", p.Ctl("lblMeilleurScore").Text)
+            Assert.Equal("16 * 5 = 80", p.Ctl("lblMaison").Text)
+            Assert.Equal("17 * 10 = 170", p.Ctl("lblBloc").Text)
+            Assert.Equal("1 * -10 = -10", p.Ctl("lblOurs").Text)
+            Assert.Equal("1 * -1 = -1", p.Ctl("lblRoche").Text)
+            Assert.Equal("339", p.Ctl("lblFinal").Text)
+            Assert.Equal("339", p.Ctl("lblMeilleurScore").Text)
             Assert.Equal("0", p.Ctl("lblScore").Text)
             Assert.Contains(p.Tags(), Function(t) t = Vide)
         End Using
