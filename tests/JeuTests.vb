@@ -4,10 +4,6 @@
 ''' </summary>
 Public Class JeuTests
 
-    Private Const Vide = 0, Balais = 1, Ours = 4, Tombe = 5, Piece = 8
-    Private Const Gazon = 9, Buisson = 10, Arbre = 11, Maison = 12, Bloc = 13, Chateau = 15
-    Private Const Crystal = 20, Roche = 21
-
     Private Shared Function Sauvegarde(ByVal lignes As Integer) As String()
         Dim s = {"500", "120", CStr(Gazon), CStr(Buisson)}.Concat(Enumerable.Range(0, 36).Select(Function(I) CStr(If(I Mod 2 = 0, Maison, Vide)))).Concat({"1"})
         Return s.Take(lignes).ToArray()

@@ -1,5 +1,12 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
+''' <summary>Les tags des pièces, tels que frmTrois les pose.</summary>
+Public Module Pieces
+    Public Const Vide = 0, Balais = 1, Ours = 4, Tombe = 5, Eglise = 6, Cathedrale = 7, Piece = 8
+    Public Const Gazon = 9, Buisson = 10, Arbre = 11, Maison = 12, Bloc = 13, Chateau = 15, GrosChateau = 16
+    Public Const Crystal = 20, Roche = 21, Pierre = 22
+End Module
+
 ''' <summary>
 ''' frmTrois ouvert comme le programme l'ouvre, dans un dossier de travail neuf. Une minuterie
 ''' ferme les fenêtres modales (messages et feuille de pointage) et note ce qu'elles étaient.

@@ -3,9 +3,6 @@
 ''' </summary>
 Public Class ReglesTests
 
-    Private Const Vide = 0, Balais = 1, Ours = 4, Tombe = 5, Eglise = 6, Cathedrale = 7, Piece = 8
-    Private Const Gazon = 9, Arbre = 11, GrosChateau = 16, Crystal = 20, Roche = 21, Pierre = 22
-
     <Fact>
     Public Sub DeuxPareilsOuUnBoutDeLigneNeFusionnentPas()
         Using p As New Partie
