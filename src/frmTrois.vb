@@ -395,6 +395,7 @@ Public Class frmTrois
 
         'Transmettre
         For I As Byte = 0 To mlblTableauScore.Length - 1
+            mlblTableauScore(I).Text = "0"
 
             'Si l'element n'est pas à zéro
             If mbytTableauScore(I) > 0 Then
@@ -431,6 +432,7 @@ Public Class frmTrois
         'Mettre le score final
         frmPointage.lblFinal.Text = intChaine
 
+        frmPointage.lblFinDePartie.Text = "GameOver"
         ' In cheat mode the high score is never updated.
         If ModeTriche1.Hey Then
             frmPointage.lblFinDePartie.Text = "Tricheur"

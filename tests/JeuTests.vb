@@ -149,6 +149,23 @@ Public Class JeuTests
     End Sub
 
     <Fact>
+    Public Sub UneDeuxiemeFeuilleNeGardeRienDeLaPremiere()
+        Using p As New Partie
+            p.Cliquer(p.Ctl("ModeTriche1"))
+            FinirLaPartie(p)
+            Assert.Equal("1 * -10 = -10", p.Ctl("lblOurs").Text)
+            Assert.Equal("Tricheur", p.Ctl("lblFinDePartie").Text)
+            p.Poser(Gazon, Enumerable.Range(0, 35).SelectMany(Function(I) {I, Maison + (I \ 6 + I Mod 6) Mod 2}).ToArray())
+            p.Cliquer(p.Tuile(35))
+            Assert.Equal("18 * 10 = 180", p.Ctl("lblBloc").Text)
+            Assert.Equal("0", p.Ctl("lblOurs").Text)
+            Assert.Equal("0", p.Ctl("lblRoche").Text)
+            Assert.Equal("265", p.Ctl("lblFinal").Text)
+            Assert.Equal("GameOver", p.Ctl("lblFinDePartie").Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LaFeuilleSImprimeEnApercu()
         Using p As New Partie With {.Imprimer = True}
             FinirLaPartie(p)
