@@ -122,9 +122,9 @@ Public Class JeuTests
         End Using
     End Sub
 
-    ''' <summary>Un ours, une roche et un damier de maisons et de blocs, plein sauf la tuile 35, où va un gazon.</summary>
-    Private Shared Sub FinirLaPartie(ByVal p As Partie)
-        p.Poser(Gazon, {0, Ours, 1, Roche}.Concat(Enumerable.Range(2, 33).SelectMany(Function(I) {I, If((I \ 6 + I Mod 6) Mod 2 = 0, Maison, Bloc)})).ToArray())
+    ''' <summary>Un damier de maisons et de blocs, où paires pose d'autres pièces, plein sauf la tuile 35, où va un gazon.</summary>
+    Private Shared Sub FinirLaPartie(ByVal p As Partie, ByVal ParamArray paires() As Integer)
+        p.Poser(Gazon, Enumerable.Range(0, 35).SelectMany(Function(I) {I, If((I \ 6 + I Mod 6) Mod 2 = 0, Maison, Bloc)}).Concat(paires).ToArray())
         p.Cliquer(p.Tuile(35))
     End Sub
 
@@ -133,7 +133,7 @@ Public Class JeuTests
         Using p As New Partie
             p.Poser(Gazon, 5, Piece)
             p.Cliquer(p.Tuile(5))
-            FinirLaPartie(p)
+            FinirLaPartie(p, 0, Ours, 1, Roche)
             Assert.NotNull(p.Feuille)
             Assert.DoesNotContain(CType(p.Composant("dlgApercue"), Form).Text, p.Titres)
             Assert.Equal("100", p.Ctl("lblInitial").Text)
@@ -152,11 +152,10 @@ Public Class JeuTests
     Public Sub UneDeuxiemeFeuilleNeGardeRienDeLaPremiere()
         Using p As New Partie
             p.Cliquer(p.Ctl("ModeTriche1"))
-            FinirLaPartie(p)
+            FinirLaPartie(p, 0, Ours, 1, Roche)
             Assert.Equal("1 * -10 = -10", p.Ctl("lblOurs").Text)
             Assert.Equal("Tricheur", p.Ctl("lblFinDePartie").Text)
-            p.Poser(Gazon, Enumerable.Range(0, 35).SelectMany(Function(I) {I, Maison + (I \ 6 + I Mod 6) Mod 2}).ToArray())
-            p.Cliquer(p.Tuile(35))
+            FinirLaPartie(p)
             Assert.Equal("18 * 10 = 180", p.Ctl("lblBloc").Text)
             Assert.Equal("0", p.Ctl("lblOurs").Text)
             Assert.Equal("0", p.Ctl("lblRoche").Text)
@@ -168,7 +167,7 @@ Public Class JeuTests
     <Fact>
     Public Sub LaFeuilleSImprimeEnApercu()
         Using p As New Partie With {.Imprimer = True}
-            FinirLaPartie(p)
+            FinirLaPartie(p, 0, Ours, 1, Roche)
             Dim apercu As PrintPreviewDialog = p.Composant("dlgApercue")
             Assert.Contains(apercu.Text, p.Titres)
             Assert.Same(p.Composant("prtDocument"), apercu.Document)
@@ -195,7 +194,7 @@ Public Class JeuTests
             p.Ctl("picSuivant").Tag = Gazon
             p.Cliquer(p.Tuile(1))
             Assert.Equal(Chateau, CInt(p.Ctl("picSuivant").Tag))
-            FinirLaPartie(p)
+            FinirLaPartie(p, 0, Ours, 1, Roche)
             Assert.Equal("Tricheur", p.Ctl("lblFinDePartie").Text)
             Assert.Equal("0", p.Ctl("lblMeilleurScore").Text)
         End Using
