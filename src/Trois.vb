@@ -115,7 +115,7 @@ Public Class Trois
     'Ce qu'il y a sur ma grille
     Private Sub CliqueTuile(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        If sender.tag = 0 Then
+        If sender.tag = 0 And picSuivant.Tag <> mtagRobot Then
 
             ' Only grass, bush, tree and higher merge when placed.
             If picSuivant.Tag >= mtagGrass Then
@@ -158,6 +158,8 @@ Public Class Trois
                 ' A robot on an empty tile is not used up and the monsters don't move.
                 Exit Sub
             End If
+        Else
+            Exit Sub
         End If
 
         ' Monsters move once after every click that used up the next item.
@@ -352,7 +354,7 @@ Public Class Trois
                 mpicGrille(aBuster).Image = My.Resources.Pouf
             Next
 
-            If mpicGrille(J).Tag < mtagCoin Or (mpicGrille(J).Tag >= mtagGrass And mpicGrille(J).Tag < mpicGrille.Length) Then
+            If mpicGrille(J).Tag < mtagCoin Or (mpicGrille(J).Tag >= mtagGrass And mpicGrille(J).Tag < mresSprite.Length - 1) Then
 
                 mpicGrille(J).Tag += 1
                 tmrPouf.Enabled = True
@@ -387,7 +389,7 @@ Public Class Trois
         'Ici j'ai ajouté tous les monstres dans ma collection
 
         'Je parcours ma collection
-        For Each I In mcollAccumulateur
+        For Each I In New ArrayList(mcollAccumulateur)
 
             'Tous mes monstres se font pouf, pour commencer
             mpicGrille(I).Tag = 0

@@ -129,9 +129,9 @@ Public Class frmTrois
             AddHandler mpicGrille(I).Click, AddressOf CliqueTuile
         Next
 
+        Dim srReader As IO.StreamReader = Nothing
         Try
             'Alors, essaie de retrouver la dernière partie si possible
-            Dim srReader As IO.StreamReader
             Dim I As Byte
             ' The path is relative, so the file is looked up in the current working directory. The
             ' read order is high score, score, next piece, storage, 36 tiles, level, and it must
@@ -159,6 +159,7 @@ Public Class frmTrois
             MessageBox.Show("La derniere partie non completé a été rechargée", "Bienvenue", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Catch ex As Exception
             'Si une erreur est provoqué= c'est que fichier est vraiment introuvable
+            If srReader IsNot Nothing Then srReader.Close()
             MessageBox.Show("Impossible de charger la derniere partie, commencé à neuf", "Nouvelle Partie", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ' A missing file, a short file or an unparsable line all land here. Values read before
             ' the failure stay assigned. NouvellePartie resets the grid, score, storage and level
@@ -553,7 +554,7 @@ Public Class frmTrois
         ' This runs after the tile has its final tag, so neighbouring bears see it as occupied
         ' when checking whether they are trapped.
         VerificationAdjacenteDesIdentiques(I, mtagOurs)
-        For Each Index As Byte In mcollAccumulateur
+        For Each Index As Byte In New ArrayList(mcollAccumulateur)
             PlacerUnOurs(Index)
         Next
     End Sub
@@ -766,7 +767,12 @@ Public Class frmTrois
                 mpicGrille(Index).Image = My.Resources.Add5
                 mintScore += 5
             Next
-            mpicGrille(I).Tag = sbytTag + 1
+            If sbytTag = mtagGrosChateau Then
+                mbytLevel += 1
+                mpicGrille(I).Tag = mtagGrosChateau + mbytLevel
+            Else
+                mpicGrille(I).Tag = sbytTag + 1
+            End If
             Return True
         End If
 

@@ -71,6 +71,11 @@ Public Class JeuTests
             p.Poser(Crystal)
             p.Cliquer(p.Tuile(35))
             Assert.Equal(Roche, p.Tags()(35))
+            p.Poser(Crystal, 1, GrosChateau, 2, GrosChateau)
+            p.Cliquer(p.Tuile(0))
+            p.Poser(GrosChateau, 1, GrosChateau, 2, GrosChateau)
+            p.Cliquer(p.Tuile(0))
+            Assert.Equal(GrosChateau + 2, p.Tags()(0))
         End Using
     End Sub
 
@@ -81,6 +86,9 @@ Public Class JeuTests
             p.Cliquer(p.Tuile(6))
             Assert.Equal(Tombe, p.Tags()(0))
             Assert.Equal({Vide, Ours}, {14, 15}.Select(Function(I) p.Tags()(I)))
+            p.Poser(Maison, 0, Ours, 2, Ours, 3, Bloc, 6, Bloc, 8, Bloc)
+            p.Cliquer(p.Tuile(1))
+            Assert.Equal({Tombe, Tombe}, {0, 2}.Select(Function(I) p.Tags()(I)))
         End Using
     End Sub
 
