@@ -20,7 +20,7 @@ Public Class frmTrois
 
     Private Const mtagBot1 As Integer = 17
     Private Const mtagBot2 As Integer = 18
-    Private Const mtagbot3 As Integer = 19
+    Private Const mtagBot3 As Integer = 19
 
     Private Const mtagRock As Integer = 21
     Private Const mtagDiamond As Integer = 20
@@ -47,7 +47,7 @@ Public Class frmTrois
     Private Sub Debut(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Création des ressources
         ReDim mresSprite(22)
-        mresSprite(0) = My.Resources.Vide
+        mresSprite(mtagVide) = My.Resources.Vide
         mresSprite(mtagBalais) = My.Resources.broom
         mresSprite(mtagOursPolaire) = My.Resources.polarbear
         mresSprite(mtagPandaKungfu) = My.Resources.panda
@@ -56,19 +56,19 @@ Public Class frmTrois
         mresSprite(mtagEglise) = My.Resources.church
         mresSprite(mtagCathedral) = My.Resources.cathedral
         mresSprite(mtagCoin) = My.Resources.coin
-        mresSprite(9) = My.Resources.grass
-        mresSprite(10) = My.Resources.bush
-        mresSprite(11) = My.Resources.tree
-        mresSprite(12) = My.Resources.house
-        mresSprite(13) = My.Resources.bloc
-        mresSprite(14) = My.Resources.condo
-        mresSprite(15) = My.Resources.castle
-        mresSprite(16) = My.Resources.bigcastle
-        mresSprite(17) = My.Resources.bot1
-        mresSprite(18) = My.Resources.bot2
-        mresSprite(19) = My.Resources.bot3
+        mresSprite(mtagGrass) = My.Resources.grass
+        mresSprite(mtagBush) = My.Resources.bush
+        mresSprite(mtagTree) = My.Resources.tree
+        mresSprite(mtagMaison) = My.Resources.house
+        mresSprite(mtagBloc) = My.Resources.bloc
+        mresSprite(mtagCondo) = My.Resources.condo
+        mresSprite(mtagChateau) = My.Resources.castle
+        mresSprite(mtagGrosChateau) = My.Resources.bigcastle
+        mresSprite(mtagBot1) = My.Resources.bot1
+        mresSprite(mtagBot2) = My.Resources.bot2
+        mresSprite(mtagBot3) = My.Resources.bot3
         mresSprite(mtagDiamond) = My.Resources.diamond
-        mresSprite(21) = My.Resources.Rock
+        mresSprite(mtagRock) = My.Resources.Rock
         mresSprite(mtagStone) = My.Resources.Stone
 
         'Création des contrôles
@@ -197,7 +197,7 @@ Public Class frmTrois
 
     Private Sub ClickStockage(ByVal sender As Object, ByVal e As System.EventArgs) Handles picStockage.Click
         'Echange l'élément d'en haut à gauche avec ce qu'on a en main
-        If picStockage.Tag = 0 Then
+        If picStockage.Tag = mtagVide Then
             ' Storing into an empty slot uses up the current piece and draws a new one. No turn
             ' passes, so bears do not move.
             picStockage.Tag = picSuivant.Tag
