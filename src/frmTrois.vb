@@ -39,8 +39,8 @@ Public Class frmTrois
     Private mcollAccumulateur As New Collection
     Private mintScore As Integer
     Private mintHighScore As Integer
-    Private mbytTableauScore(mtagBush - 1) As Byte
-    Private mlblTableauScore(mtagBush - 1) As Label
+    Private mbytTableauScore(8) As Byte
+    Private mlblTableauScore(8) As Label
     Private mbytLevel As Byte
     Private mboolReset As Boolean
 
@@ -463,15 +463,14 @@ Public Class frmTrois
             Randomize()
             ' CInt rounds, so sglChance runs from 0 to 100. The tests below run in order and the
             ' first divisor wins: 0 and 26 give a crystal, 22 a broom, 14 a tree, 9 a bear, 4 a
-            ' bush, and 1 gives grass. Here mtagBloc and mtagTree serve only as the divisors 13
-            ' and 11.
+            ' bush, and 1 gives grass.
             sglChance = CInt(Rnd() * 100)
 
             'Change le visuel
-            If sglChance Mod mtagBloc = 0 Then
+            If sglChance Mod 13 = 0 Then
                 picSuivant.Tag = mtagDiamond
                 lblAide.Text = mtxtDiamand
-            ElseIf sglChance Mod mtagTree = 0 Then
+            ElseIf sglChance Mod 11 = 0 Then
                 picSuivant.Tag = mtagBalais
                 lblAide.Text = mtxtBalais
             ElseIf sglChance Mod 7 = 0 Then
