@@ -307,7 +307,7 @@ Public Class Trois
         While intCourant <> mcollAccumulateur.Count
             intCourant = mcollAccumulateur.Count
             For I1 As Byte = I To intCourant
-                Dim I2 As Byte = CByte(mcollAccumulateur(I1))
+                Dim I2 As Byte = mcollAccumulateur(I1)
 
                 'Ici, je vais tester si je peux aller en haut ou pas
                 If IdentiqueEnHaut(I2) AndAlso PasDansLaCollection(IndexDeHaut(I2)) Then

@@ -423,7 +423,7 @@ Public Class frmTrois
                 intChaine += bytResult
 
                 'la première partie, est juste pour afficher sur les étiquettes du forumlaire-finale
-                mlblTableauScore(I).Text = CStr(mbytTableauScore(I)) & " * " & intModular & " = " & bytResult
+                mlblTableauScore(I).Text = mbytTableauScore(I) & " * " & intModular & " = " & bytResult
             End If
         Next
 
@@ -654,21 +654,21 @@ Public Class frmTrois
     Public Function VerificationDeHaut(ByVal I As Byte, ByVal bytTag As Byte) As Boolean
         ' I - 6 is computed as Integer, so tile 3 gives -3 instead of wrapping, and AndAlso skips
         ' the array read.
-        Return CBool(CBool(I - 6 > -1) AndAlso CBool(mpicGrille(I - 6).Tag = bytTag))
+        Return I - 6 > -1 AndAlso mpicGrille(I - 6).Tag = bytTag
     End Function
 
     Public Function VerificationDeBas(ByVal I As Byte, ByVal bytTag As Byte) As Boolean
-        Return CBool(CBool(I + 6 < mpicGrille.Length) AndAlso CBool(mpicGrille(I + 6).Tag = bytTag))
+        Return I + 6 < mpicGrille.Length AndAlso mpicGrille(I + 6).Tag = bytTag
     End Function
 
     Public Function VerificationDeGauche(ByVal L As Byte, ByVal bytTag As Byte) As Boolean
         ' Tile 6 has no left neighbour because 6 Mod 6 = 0. This keeps rows from wrapping.
-        Return CBool(CBool(L Mod 6 <> 0) AndAlso CBool(mpicGrille(L - 1).Tag = bytTag))
+        Return L Mod 6 <> 0 AndAlso mpicGrille(L - 1).Tag = bytTag
     End Function
 
     Public Function VerificationDeDroite(ByVal I As Byte, ByVal bytTag As Byte) As Boolean
         ' Tile 5 has no right neighbour because (5 + 1) Mod 6 = 0.
-        Return CBool(CBool((I + 1) Mod 6 <> 0) AndAlso CBool(mpicGrille(I + 1).Tag = bytTag))
+        Return (I + 1) Mod 6 <> 0 AndAlso mpicGrille(I + 1).Tag = bytTag
     End Function
 
     ''' <summary>
@@ -682,19 +682,19 @@ Public Class frmTrois
         Dim fnDroite = Function(I As Byte) I + 1
 
         'Vérification du haut
-        If VerificationDeHaut(L, bytTag) AndAlso PasDansLaCollection(CByte(fnHaut(L))) Then mcollAccumulateur.Add(fnHaut(L))
+        If VerificationDeHaut(L, bytTag) AndAlso PasDansLaCollection(fnHaut(L)) Then mcollAccumulateur.Add(fnHaut(L))
 
         'Vérification du bas
-        If VerificationDeBas(L, bytTag) AndAlso PasDansLaCollection(CByte(fnBas(L))) Then mcollAccumulateur.Add(fnBas(L))
+        If VerificationDeBas(L, bytTag) AndAlso PasDansLaCollection(fnBas(L)) Then mcollAccumulateur.Add(fnBas(L))
 
         'Vérification du droite
-        If VerificationDeDroite(L, bytTag) AndAlso PasDansLaCollection(CByte(fnDroite(L))) Then
+        If VerificationDeDroite(L, bytTag) AndAlso PasDansLaCollection(fnDroite(L)) Then
             mcollAccumulateur.Add(fnDroite(L))
 
         End If
 
         'Vérificaion du gauche
-        If VerificationDeGauche(L, bytTag) AndAlso PasDansLaCollection(CByte(fnGauche(L))) Then mcollAccumulateur.Add(fnGauche(L))
+        If VerificationDeGauche(L, bytTag) AndAlso PasDansLaCollection(fnGauche(L)) Then mcollAccumulateur.Add(fnGauche(L))
     End Sub
 
     ''' <summary>
@@ -732,8 +732,8 @@ Public Class frmTrois
     End Function
 
     Public Function OursQuiPeutBouger(ByVal L As Byte) As Boolean
-        Return CBool(VerificationDeHaut(L, mtagVide) Or VerificationDeBas(L, mtagVide) _
-        Or VerificationDeDroite(L, mtagVide) Or VerificationDeGauche(L, mtagVide))
+        Return VerificationDeHaut(L, mtagVide) Or VerificationDeBas(L, mtagVide) _
+        Or VerificationDeDroite(L, mtagVide) Or VerificationDeGauche(L, mtagVide)
     End Function
 
     ''' <summary>
