@@ -101,9 +101,9 @@ Public Class Trois
         Else
 
             'Sinon j'echange et je prends le tag dans une variable
-            Dim kill As Integer = picStockage.Tag
+            Dim tagTemp As Integer = picStockage.Tag
             picStockage.Tag = picSuivant.Tag
-            picSuivant.Tag = kill
+            picSuivant.Tag = tagTemp
         End If
 
         picStockage.Image = mresSprite(picStockage.Tag)

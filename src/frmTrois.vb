@@ -173,20 +173,20 @@ Public Class frmTrois
         'Maintenant, essaye de sauvegarder la partie
         Try
             Dim I As Byte
-            Dim intWriter As IO.StreamWriter
+            Dim swWriter As IO.StreamWriter
             ' False overwrites the file. Debut reads these lines back in the same order, so both
             ' lists must change together.
-            intWriter = My.Computer.FileSystem.OpenTextFileWriter("DernierePartie.txt", False)
+            swWriter = My.Computer.FileSystem.OpenTextFileWriter("DernierePartie.txt", False)
 
-            intWriter.WriteLine(mintHighScore)
-            intWriter.WriteLine(mintScore)
-            intWriter.WriteLine(picSuivant.Tag)
-            intWriter.WriteLine(picStockage.Tag)
+            swWriter.WriteLine(mintHighScore)
+            swWriter.WriteLine(mintScore)
+            swWriter.WriteLine(picSuivant.Tag)
+            swWriter.WriteLine(picStockage.Tag)
             For I = 0 To mpicGrille.Length - 1
-                intWriter.WriteLine(mpicGrille(I).Tag)
+                swWriter.WriteLine(mpicGrille(I).Tag)
             Next
-            intWriter.WriteLine(mbytLevel)
-            intWriter.Close()
+            swWriter.WriteLine(mbytLevel)
+            swWriter.Close()
             MessageBox.Show("La partie a été sauvegardé pour plus tard!", "Au revoir!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Catch ex As Exception
             'Une erreur est survenu lors de la creation _(i.e: accès refusé malgré le success de l'ouverture)
@@ -363,8 +363,8 @@ Public Class frmTrois
     ''' </summary>
     Public Sub ConstruireLeScoreFinale()
 
-        Dim intChaine As Integer = mintScore
-        Dim bytResult As Integer
+        Dim intScoreFinal As Integer = mintScore
+        Dim intResult As Integer
         Dim intModular As Integer
 
 
@@ -417,13 +417,13 @@ Public Class frmTrois
                 End Select
 
                 'Multiplie le nombre d'elements par la consigne du jeu
-                bytResult = mbytTableauScore(I) * intModular
+                intResult = mbytTableauScore(I) * intModular
 
                 'Transfer au grand chiffre
-                intChaine += bytResult
+                intScoreFinal += intResult
 
                 'la première partie, est juste pour afficher sur les étiquettes du forumlaire-finale
-                mlblTableauScore(I).Text = mbytTableauScore(I) & " * " & intModular & " = " & bytResult
+                mlblTableauScore(I).Text = mbytTableauScore(I) & " * " & intModular & " = " & intResult
             End If
         Next
 
@@ -431,7 +431,7 @@ Public Class frmTrois
         frmPointage.lblInitial.Text = mintScore
 
         'Mettre le score final
-        frmPointage.lblFinal.Text = intChaine
+        frmPointage.lblFinal.Text = intScoreFinal
 
         frmPointage.lblFinDePartie.Text = "GameOver"
         ' In cheat mode the high score is never updated.
@@ -443,8 +443,8 @@ Public Class frmTrois
             End If
 
             'Et, 'Garder le vrai-score dans le calcul'
-            If intChaine > mintHighScore Then
-                mintHighScore = intChaine
+            If intScoreFinal > mintHighScore Then
+                mintHighScore = intScoreFinal
             End If
         End If
 
@@ -452,7 +452,7 @@ Public Class frmTrois
 
     Public Sub ChoisirUnNouvelElement()
         'Aléatoirement choisira un élement à être le prochain sur celui qui as la chance de tomber.
-        Dim sglChance As Integer
+        Dim intChance As Integer
 
         'icone par défaut et indice par défaut
         If ModeTriche1.Hey Then
@@ -461,25 +461,25 @@ Public Class frmTrois
         Else
 
             Randomize()
-            ' CInt rounds, so sglChance runs from 0 to 100. The tests below run in order and the
+            ' CInt rounds, so intChance runs from 0 to 100. The tests below run in order and the
             ' first divisor wins: 0 and 26 give a crystal, 22 a broom, 14 a tree, 9 a bear, 4 a
             ' bush, and 1 gives grass.
-            sglChance = CInt(Rnd() * 100)
+            intChance = CInt(Rnd() * 100)
 
             'Change le visuel
-            If sglChance Mod 13 = 0 Then
+            If intChance Mod 13 = 0 Then
                 picSuivant.Tag = mtagDiamond
                 lblAide.Text = mtxtDiamand
-            ElseIf sglChance Mod 11 = 0 Then
+            ElseIf intChance Mod 11 = 0 Then
                 picSuivant.Tag = mtagBalais
                 lblAide.Text = mtxtBalais
-            ElseIf sglChance Mod 7 = 0 Then
+            ElseIf intChance Mod 7 = 0 Then
                 picSuivant.Tag = mtagTree
                 lblAide.Text = mtxtArbre
-            ElseIf sglChance Mod 3 = 0 Then
+            ElseIf intChance Mod 3 = 0 Then
                 picSuivant.Tag = mtagOurs
                 lblAide.Text = mtxtOurs
-            ElseIf sglChance Mod 2 = 0 Then
+            ElseIf intChance Mod 2 = 0 Then
                 picSuivant.Tag = mtagBush
                 lblAide.Text = mtxtBuisson
             Else
