@@ -36,7 +36,7 @@ Partial Class frmPointage
         Me.lblInitial = New System.Windows.Forms.Label
         Me.lblFinal = New System.Windows.Forms.Label
         Me.lblFinDePartie = New System.Windows.Forms.Label
-        Me.btnNouvellePartie = New System.Windows.Forms.Button
+        Me.btnImprimer = New System.Windows.Forms.Button
         Me.btnNePasImprimer = New System.Windows.Forms.Button
         Me.picMaison = New System.Windows.Forms.PictureBox
         Me.picBloc = New System.Windows.Forms.PictureBox
@@ -204,15 +204,15 @@ Partial Class frmPointage
         Me.lblFinDePartie.TabIndex = 15
         Me.lblFinDePartie.Text = "GameOver"
         '
-        'btnNouvellePartie
+        'btnImprimer
         '
-        Me.btnNouvellePartie.DialogResult = System.Windows.Forms.DialogResult.Yes
-        Me.btnNouvellePartie.Location = New System.Drawing.Point(24, 418)
-        Me.btnNouvellePartie.Name = "btnNouvellePartie"
-        Me.btnNouvellePartie.Size = New System.Drawing.Size(75, 23)
-        Me.btnNouvellePartie.TabIndex = 16
-        Me.btnNouvellePartie.Text = "Imprimer"
-        Me.btnNouvellePartie.UseVisualStyleBackColor = True
+        Me.btnImprimer.DialogResult = System.Windows.Forms.DialogResult.Yes
+        Me.btnImprimer.Location = New System.Drawing.Point(24, 418)
+        Me.btnImprimer.Name = "btnImprimer"
+        Me.btnImprimer.Size = New System.Drawing.Size(75, 23)
+        Me.btnImprimer.TabIndex = 16
+        Me.btnImprimer.Text = "Imprimer"
+        Me.btnImprimer.UseVisualStyleBackColor = True
         '
         'btnNePasImprimer
         '
@@ -376,7 +376,7 @@ Partial Class frmPointage
         '
         'frmPointage
         '
-        Me.AcceptButton = Me.btnNouvellePartie
+        Me.AcceptButton = Me.btnImprimer
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.btnNePasImprimer
@@ -388,7 +388,7 @@ Partial Class frmPointage
         Me.Controls.Add(Me.picBot2)
         Me.Controls.Add(Me.picBot1)
         Me.Controls.Add(Me.btnNePasImprimer)
-        Me.Controls.Add(Me.btnNouvellePartie)
+        Me.Controls.Add(Me.btnImprimer)
         Me.Controls.Add(Me.lblFinDePartie)
         Me.Controls.Add(Me.lblFinal)
         Me.Controls.Add(Me.lblInitial)
@@ -454,7 +454,7 @@ Partial Class frmPointage
     Friend WithEvents lblInitial As System.Windows.Forms.Label
     Friend WithEvents lblFinal As System.Windows.Forms.Label
     Friend WithEvents lblFinDePartie As System.Windows.Forms.Label
-    Friend WithEvents btnNouvellePartie As System.Windows.Forms.Button
+    Friend WithEvents btnImprimer As System.Windows.Forms.Button
     Friend WithEvents btnNePasImprimer As System.Windows.Forms.Button
     Friend WithEvents picBot1 As System.Windows.Forms.PictureBox
     Friend WithEvents picBot2 As System.Windows.Forms.PictureBox
