@@ -4,10 +4,10 @@
 Public Class ModeTriche
     Inherits UserControl
 
-    Public Property Hey As Boolean
+    Public Property Actif As Boolean
 
     Private Sub Basculer(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
-        Hey = Not Hey
+        Actif = Not Actif
     End Sub
 
 End Class

@@ -594,7 +594,7 @@ Partial Class frmTrois
         '
         Me.ModeTriche1.BackColor = System.Drawing.Color.DarkOrange
         Me.ModeTriche1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.ModeTriche1.Hey = True
+        Me.ModeTriche1.Actif = True
         Me.ModeTriche1.Location = New System.Drawing.Point(497, 429)
         Me.ModeTriche1.Name = "ModeTriche1"
         Me.ModeTriche1.Size = New System.Drawing.Size(43, 21)

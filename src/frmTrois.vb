@@ -286,7 +286,7 @@ Public Class frmTrois
         Next
         tmrPouf.Enabled = False
         If mboolReset Then
-            If Not ModeTriche1.Hey Then
+            If Not ModeTriche1.Actif Then
                 NouvellePartie()
             Else
                 ChoisirUnNouvelElement()
@@ -323,7 +323,7 @@ Public Class frmTrois
     ''' </summary>
     Public Sub NouvellePartie()
         '!rondin de code sollement utilisé lorsqu'une partie est perdu ou terminé!
-        ModeTriche1.Hey = False
+        ModeTriche1.Actif = False
         'Reinitialiser toute la grille
         For I As Byte = 0 To mpicGrille.Length - 1
             mpicGrille(I).Tag = mtagVide
@@ -435,7 +435,7 @@ Public Class frmTrois
 
         frmPointage.lblFinDePartie.Text = "GameOver"
         ' In cheat mode the high score is never updated.
-        If ModeTriche1.Hey Then
+        If ModeTriche1.Actif Then
             frmPointage.lblFinDePartie.Text = "Tricheur"
         Else
             If mbytLevel = 3 Then
@@ -455,7 +455,7 @@ Public Class frmTrois
         Dim intChance As Integer
 
         'icone par défaut et indice par défaut
-        If ModeTriche1.Hey Then
+        If ModeTriche1.Actif Then
             ' Cheat mode always gives a castle and leaves lblAide unchanged.
             picSuivant.Tag = mtagChateau
         Else
